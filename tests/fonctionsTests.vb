@@ -1,6 +1,3 @@
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
-
 Public Class fonctionsTests
 
     <Fact>
