@@ -15,9 +15,12 @@ Module fonctions
         Dim Format As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
 
         fichier_param = System.IO.File.OpenRead(nom_du_fichier)
-        Format = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        tableau = Format.Deserialize(fichier_param)
-        fichier_param.Close()
+        Try
+            Format = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+            tableau = Format.Deserialize(fichier_param)
+        Finally
+            fichier_param.Close()
+        End Try
 
     End Sub
 
@@ -27,12 +30,14 @@ Module fonctions
         fo = New Font(police, taillepolice, forme)
 
         gr.DrawString(txt, fo, couleur, l, t)
+        fo.Dispose()
+        gr.Dispose()
         Return bit
     End Function
 
     Function alea(ByVal entre As Integer, ByVal jusque As Integer, Optional ByVal randomiz As Boolean = False)
         If randomiz Then Randomize()
-        Return Math.Round((Rnd() * (jusque - entre)) + entre)
+        Return Math.Floor(Rnd() * (jusque - entre + 1)) + entre
     End Function
 
     Function distance(ByVal l1 As Integer, ByVal t1 As Integer, ByVal l2 As Integer, ByVal t2 As Integer)
@@ -53,9 +58,12 @@ Module fonctions
         Dim valeur_sauvegardée As String
 
         fichier_param = System.IO.File.OpenRead(nom_fic)
-        Dim formate = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        valeur_sauvegardée = formate.Deserialize(fichier_param)
-        fichier_param.Close()
+        Try
+            Dim formate = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+            valeur_sauvegardée = formate.Deserialize(fichier_param)
+        Finally
+            fichier_param.Close()
+        End Try
         Return valeur_sauvegardée
     End Function
 
@@ -66,7 +74,10 @@ Module fonctions
         t = t + epaisseur / 2
         w = w - epaisseur
         h = h - epaisseur
-        gr.DrawEllipse(New Pen(couleur, epaisseur), l, t, w, h)
+        Using stylo As New Pen(couleur, epaisseur)
+            gr.DrawEllipse(stylo, l, t, w, h)
+        End Using
+        gr.Dispose()
         Return bit
     End Function
 
@@ -75,6 +86,7 @@ Module fonctions
         If w_petite = 0 And h_petite = 0 Then w_petite = petite_image.Width : h_petite = petite_image.Height
 
         gr.DrawImage(petite_image, l, t, w_petite, h_petite)
+        gr.Dispose()
         Return image_arriere_plan
     End Function
 

@@ -65,11 +65,16 @@ Public Class fonctionsTests
     End Sub
 
     <Fact>
-    Sub alea_reste_dans_les_bornes()
-        For i = 1 To 200
-            Dim n As Integer = alea(3, 7, i = 1)
-            Assert.InRange(n, 3, 7)
+    Sub alea_reste_dans_les_bornes_et_tire_les_bouts_aussi_souvent()
+        Dim compte(2) As Integer
+        For i = 1 To 6000
+            Dim n As Integer = alea(0, 2, i = 1)
+            Assert.InRange(n, 0, 2)
+            compte(n) += 1
         Next
+        ' chaque valeur est attendue 2000 fois ; un bout tiré moitié moins souvent en aurait 1500
+        Assert.InRange(compte(0), 1800, 2200)
+        Assert.InRange(compte(2), 1800, 2200)
     End Sub
 
     <Fact>
