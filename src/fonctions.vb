@@ -3,11 +3,9 @@ Imports System.IO
 Module fonctions
 
     Sub charger_en_flux_vers_tableau(ByVal nom_du_fichier_binaire As String, ByRef tableau As Array, Optional ByVal dossier_ As String = "")
-        Dim dir_prog As String = Application.StartupPath
-        If dossier_ = "" Then dossier_ = dir_prog
+        If dossier_ = "" Then dossier_ = Application.StartupPath
         Dim nom_du_fichier As String = dossier_ & "\" & nom_du_fichier_binaire & ".bin"
-        Dim b_existe = My.Computer.FileSystem.FileExists(nom_du_fichier).ToString
-        If Not b_existe = True Then Exit Sub
+        If Not My.Computer.FileSystem.FileExists(nom_du_fichier) Then Exit Sub
 
         ' récupération du tableau depuis le fichier de paramètres
 
@@ -52,7 +50,7 @@ Module fonctions
         Dim nom_fic As String
         nom_fic = Application.StartupPath & "\" & nom_paramètre & ".nxb"
 
-        If Not CBool(My.Computer.FileSystem.FileExists(nom_fic).ToString) Then Exit Function
+        If Not My.Computer.FileSystem.FileExists(nom_fic) Then Exit Function
 
         Dim fichier_param As System.IO.FileStream
         Dim valeur_sauvegardée As String
@@ -93,7 +91,7 @@ Module fonctions
     Sub sauvegarder_paramètre(ByVal nom_paramètre As String, ByVal valeur As String)
         Dim nom_fic As String
         nom_fic = Application.StartupPath & "\" & nom_paramètre & ".nxb"
-        If My.Computer.FileSystem.FileExists(nom_fic).ToString Then
+        If My.Computer.FileSystem.FileExists(nom_fic) Then
             SetAttr(nom_fic, vbNormal)
             System.IO.File.Delete(nom_fic)
         End If
