@@ -102,7 +102,7 @@ Module fonctions
         donnees = System.IO.File.OpenWrite(nom_fic)
 
         format = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        If valeur Is Nothing = False Then format.Serialize(donnees, valeur)
+        If valeur IsNot Nothing Then format.Serialize(donnees, valeur)
 
         donnees.Close()
     End Sub
